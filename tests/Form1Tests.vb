@@ -102,11 +102,11 @@ Public Class Form1Tests
         AddHandler answer.Tick,
             Sub()
                 For Each d As Form In Application.OpenForms
-                    Dim buttons = d.Controls.OfType(Of Button)().Select(Function(b) b.Text).ToArray()
+                    Dim buttons = d.Controls.OfType(Of Button)().ToArray()
                     If d IsNot f AndAlso buttons.Length > 0 Then
                         ' Mono's message box keeps its text in msgbox_text.
-                        seen.Add(d.Text & "|" & d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d) & "|" & f.Label1.Text & "|" & String.Join(",", buttons))
-                        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK" OrElse b.Text = "Yes").PerformClick()
+                        seen.Add(d.Text & "|" & d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d) & "|" & f.Label1.Text & "|" & String.Join(",", buttons.Select(Function(b) b.Text)))
+                        buttons.First(Function(b) b.Text = "OK" OrElse b.Text = "Yes").PerformClick()
                         Exit Sub
                     End If
                 Next
