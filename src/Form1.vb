@@ -158,7 +158,7 @@ Public Class Form1
                 PictureBox2.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
-                    Label4.Text = CStr(1000)
+                    Label4.Text = CStr(10000)
                     Label1.Text = "STAGE CLEAR!!"
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")

@@ -105,7 +105,7 @@ Public Class Form1Tests
                     Dim buttons = d.Controls.OfType(Of Button)().ToArray()
                     If d IsNot f AndAlso buttons.Length > 0 Then
                         ' Mono's message box keeps its text in msgbox_text.
-                        seen.Add(d.Text & "|" & d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d) & "|" & f.Label1.Text & "|" & String.Join(",", buttons.Select(Function(b) b.Text)))
+                        seen.Add(d.Text & "|" & d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d) & "|" & f.Label1.Text & "|" & f.Label4.Text & "|" & String.Join(",", buttons.Select(Function(b) b.Text)))
                         buttons.First(Function(b) b.Text = "OK" OrElse b.Text = "Yes").PerformClick()
                         Exit Sub
                     End If
@@ -116,7 +116,7 @@ Public Class Form1Tests
         f.Field("youpoint") = 9990
         f.Press("8"c)
         answer.Dispose()
-        Assert.Equal(New String() {"試合終了|42秒かかりました。|STAGE CLEAR!!|OK", "part|再チェレンジしますか？|STAGE CLEAR!!|Yes,No"}, seen)
+        Assert.Equal(New String() {"試合終了|42秒かかりました。|STAGE CLEAR!!|10000|OK", "part|再チェレンジしますか？|STAGE CLEAR!!|10000|Yes,No"}, seen)
         Assert.Equal("0", f.Label4.Text)
         Assert.Equal("You", f.Label1.Text)
         Assert.Equal(0, f.Field("time"))
