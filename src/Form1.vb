@@ -114,13 +114,10 @@ Public Class Form1
     ''' scored twice.
     ''' </summary>
     Private Sub Form1_keypress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        Dim chek As Boolean
-        ' chek never changes, so Visible = chek tests for a shown target.
-        chek = True
         ' KeyChar is a character, so the digit keys in the top row and on the keypad score the
         ' same way.
         If CStr(e.KeyChar) = "7" Then
-            If PictureBox1.Visible = chek Then
+            If PictureBox1.Visible Then
                 PictureBox1.Visible = False
                 youpoint = youpoint + 10
                 ' An exact match works only because the score moves in steps of 10 from 0. Any
@@ -154,7 +151,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "8" Then
-            If PictureBox2.Visible = chek Then
+            If PictureBox2.Visible Then
                 PictureBox2.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -180,7 +177,7 @@ Public Class Form1
         End If
 
         If CStr(e.KeyChar) = "9" Then
-            If PictureBox3.Visible = chek Then
+            If PictureBox3.Visible Then
                 PictureBox3.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -202,7 +199,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "4" Then
-            If PictureBox4.Visible = chek Then
+            If PictureBox4.Visible Then
                 PictureBox4.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -224,7 +221,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "5" Then
-            If PictureBox5.Visible = chek Then
+            If PictureBox5.Visible Then
                 PictureBox5.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -246,7 +243,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "6" Then
-            If PictureBox6.Visible = chek Then
+            If PictureBox6.Visible Then
                 PictureBox6.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -268,7 +265,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "1" Then
-            If PictureBox7.Visible = chek Then
+            If PictureBox7.Visible Then
                 PictureBox7.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -290,7 +287,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "2" Then
-            If PictureBox8.Visible = chek Then
+            If PictureBox8.Visible Then
                 PictureBox8.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
@@ -312,7 +309,7 @@ Public Class Form1
             Label4.Text = CStr(youpoint)
         End If
         If CStr(e.KeyChar) = "3" Then
-            If PictureBox9.Visible = chek Then
+            If PictureBox9.Visible Then
                 PictureBox9.Visible = False
                 youpoint = youpoint + 10
                 If youpoint = 10000 Then
