@@ -33,10 +33,6 @@ Public Class Form1
     ''' Counts Timer20 ticks. It equals seconds only while that timer's interval is 1000 ms.
     ''' </summary>
     Dim time As Long
-    ''' <summary>
-    ''' Holds the Yes/No answer as text. MsgBoxResult.Yes converts to "6".
-    ''' </summary>
-    Dim resurt As String
 
 #End Region
     ''' <summary>
@@ -128,11 +124,9 @@ Public Class Form1
                     ' while a modal MsgBox is open, but the reported time does not grow.
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    ' Style 4 shows Yes and No buttons.
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
                     ' Yes restarts the score and the clock. The targets keep their current
                     ' visibility.
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -159,8 +153,7 @@ Public Class Form1
                     Label1.Text = "STAGE CLEAR!!"
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -183,8 +176,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -205,8 +197,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -227,8 +218,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -249,8 +239,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -271,8 +260,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -293,8 +281,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
@@ -315,8 +302,7 @@ Public Class Form1
                 If youpoint = 10000 Then
                     Timer20.Enabled = False
                     MsgBox(CStr(time) & "秒かかりました。", 0, "試合終了")
-                    resurt = (CStr(MsgBox("再チェレンジしますか？", 4)))
-                    If resurt = "6" Then
+                    If MsgBox("再チェレンジしますか？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         time = 0
                         Label4.Text = CStr(0)
                         youpoint = 0
